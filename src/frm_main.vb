@@ -39,8 +39,9 @@ Public Class frm_main
                 End If
             Else
                 '置換結果表示
-                Replace_text = System.Text.RegularExpressions.Regex.Replace(Txt_Target.Text, Txt_Pattern.Text, Txt_Replace.Text)
+                Replace_text = System.Text.RegularExpressions.Regex.Replace(Txt_Target.Text, Txt_Pattern.Text, Txt_Replace.Text, If(Chk_IgnoreCase.Checked, System.Text.RegularExpressions.RegexOptions.IgnoreCase, System.Text.RegularExpressions.RegexOptions.None))
                 form2.ShowDialog()
+                form2.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)

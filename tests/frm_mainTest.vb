@@ -89,5 +89,10 @@ Public Class frm_mainTest
         frm.Txt_Replace.Text = "$3.$2.$1"
         Dim result = Assert.IsType(Of Form2)(Click_OK())
         Assert.Equal("15.12.2026", result.Txt_Result.Text)
+        frm.Chk_IgnoreCase.Checked = True
+        frm.Txt_Pattern.Text = "X"
+        frm.Txt_Replace.Text = "-"
+        frm.Txt_Target.Text = "axbXc"
+        Assert.Equal("a-b-c", Assert.IsType(Of Form2)(Click_OK()).Txt_Result.Text)
     End Sub
 End Class
